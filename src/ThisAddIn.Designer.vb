@@ -45,3 +45,25 @@ Friend NotInheritable Class WindowFormRegionCollection
     Inherits Microsoft.Office.Tools.Outlook.FormRegionReadOnlyCollection
     
 End Class
+
+<System.Diagnostics.DebuggerNonUserCode()>  _
+Public NotInheritable Class SendToKBDesk
+    Inherits Microsoft.Office.Tools.Outlook.OutlookAddIn
+    
+    Public Sub New()
+        Globals.SendToKBDesk = Me
+    End Sub
+End Class
+
+<System.Diagnostics.DebuggerNonUserCode()>  _
+Friend NotInheritable Class Globals
+    Friend Shared SendToKBDesk As SendToKBDesk
+    
+    Friend Shared ReadOnly Ribbons As New ThisRibbonCollection
+    
+    Friend Shared ReadOnly Property FormRegions As ThisFormRegionCollection
+        Get
+            Return New ThisFormRegionCollection(SendToKBDesk.FormRegions.Keys.ToList())
+        End Get
+    End Property
+End Class
